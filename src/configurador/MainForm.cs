@@ -260,22 +260,21 @@ namespace configurador
                     filial.endpointhomoboleto = tbUrlBoletoHomo.Text.Trim();
                     filial.endpointprodtoken = tbUrlTokenProd.Text.Trim();
                     filial.endpointhomotoken = tbUrlTokenHomo.Text.Trim();
-                    // Counts the grid rows that have a non-null Nome, skipping the new-row
-                    // placeholder. It then copies that many rows from the top of the grid, so the
-                    // named rows are expected to come first.
-                    int compQtd = 0;
+                    filial.criptografia = cbCriptografar.Checked ? "s" : "n";
+                    // Copies the grid rows that have a non-null Nome, wherever they stand,
+                    // skipping the new-row placeholder.
+                    ArrayList complementos = new ArrayList();
                     for (int x = 0; x < dgvComplemento.RowCount; x++)
                         if (!dgvComplemento.Rows[x].IsNewRow)
                             if (dgvComplemento[0, x].Value != null)
-                                compQtd++;
-                    filial.Complemento = new integrador_hub.parametrosFilialComplemento[compQtd];
-                    for (int x = 0; x < compQtd; x++)
-                    {
-                        filial.Complemento[x] = new integrador_hub.parametrosFilialComplemento();
-                        filial.Complemento[x].Nome = dgvComplemento[0, x].Value.ToString();
-                        // An empty Valor cell is stored as "" rather than null.
-                        filial.Complemento[x].Valor = dgvComplemento[1, x].Value != null ? dgvComplemento[1, x].Value.ToString() : "";
-                    }
+                            {
+                                integrador_hub.parametrosFilialComplemento complemento = new integrador_hub.parametrosFilialComplemento();
+                                complemento.Nome = dgvComplemento[0, x].Value.ToString();
+                                // An empty Valor cell is stored as "" rather than null.
+                                complemento.Valor = dgvComplemento[1, x].Value != null ? dgvComplemento[1, x].Value.ToString() : "";
+                                complementos.Add(complemento);
+                            }
+                    filial.Complemento = (integrador_hub.parametrosFilialComplemento[])complementos.ToArray(typeof(integrador_hub.parametrosFilialComplemento));
                     break;
                 }
                 ++i;
@@ -652,18 +651,9 @@ namespace configurador
                 this.prms.Items = new integrador_hub.parametrosFilial[this.filiais.Count];
                 int cont = 0;
                 foreach (integrador_hub.parametrosFilial filial in this.filiais)
-                {
-                    // Passwords of records marked "s" are encrypted just before serialization. The
-                    // same record objects from filiais are placed into prms.Items.
-                    if (filial.criptografia != null && filial.criptografia.Equals("s"))
-                    {
-                        hubbancariocomum.Criptografia cripto = new hubbancariocomum.Criptografia();
-                        string senhaCrip = cripto.Encrypt(filial.senha);
-                        filial.senha = senhaCrip;
-                    }
                     this.prms.Items[cont++] = filial;
-                }
-                // Serializes to memory, reloads the text into an XmlDocument and saves that
+                // Serializes to memory, reloads the text into an XmlDocument, encrypts there the
+                // passwords of records marked "s" (filiais keeps them plain) and saves that
                 // document over integrador_hubbancario.xml. The whole file is rewritten on every
                 // confirm.
                 MemoryStream stream = new MemoryStream(512000);
@@ -675,6 +665,8 @@ namespace configurador
                 string xmlString = System.Text.Encoding.UTF8.GetString(bytes);
                 XmlDocument xml = new XmlDocument();
                 xml.LoadXml(xmlString);
+                foreach (XmlNode senha in xml.SelectNodes("/parametros/filial[criptografia='s']/senha"))
+                    senha.InnerText = new hubbancariocomum.Criptografia().Encrypt(senha.InnerText);
                 xml.Save("integrador_hubbancario.xml");
             }
             finally
@@ -728,25 +720,15 @@ namespace configurador
             // shortened list. When f is 0 it stays at the first remaining record.
             if (this.f > 0)
                 this.f--;
-            else if (this.f < this.filiais.Count - 1)
-                this.f++;
             MessageBox.Show("Configuração excluída");
             this.MostraDados();
             // The file is rebuilt from the remaining records, using the same
-            // encrypt-then-serialize steps as confirm.
+            // serialize-then-encrypt steps as confirm.
             this.prms = new integrador_hub.parametros();
             this.prms.Items = new integrador_hub.parametrosFilial[filiais.Count];
             int cont = 0;
             foreach (integrador_hub.parametrosFilial filialt in this.filiais)
-            {
-                if (filialt.criptografia != null && filialt.criptografia.Equals("s"))
-                {
-                    hubbancariocomum.Criptografia cripto = new hubbancariocomum.Criptografia();
-                    string senhaCrip = cripto.Encrypt(filialt.senha);
-                    filialt.senha = senhaCrip;
-                }
                 this.prms.Items[cont++] = filialt;
-            }
             MemoryStream stream = new MemoryStream(512000);
             XmlSerializer serializer = new XmlSerializer(typeof(integrador_hub.parametros));
             serializer.Serialize(stream, this.prms);
@@ -756,6 +738,8 @@ namespace configurador
             string xmlString = System.Text.Encoding.UTF8.GetString(bytes);
             XmlDocument xml = new XmlDocument();
             xml.LoadXml(xmlString);
+            foreach (XmlNode senha in xml.SelectNodes("/parametros/filial[criptografia='s']/senha"))
+                senha.InnerText = new hubbancariocomum.Criptografia().Encrypt(senha.InnerText);
             xml.Save("integrador_hubbancario.xml");
         }
         #endregion
@@ -1375,6 +1359,7 @@ namespace configurador
             this.tbSenha.PasswordChar = '*';
             this.tbSenha.Size = new System.Drawing.Size(231, 20);
             this.tbSenha.TabIndex = 1;
+            this.tbSenha.Enter += new System.EventHandler(this.TbSenhaEnter);
             // 
             // label9
             // 
@@ -1398,6 +1383,7 @@ namespace configurador
             this.cbCriptografar.TabIndex = 2;
             this.cbCriptografar.Text = "Criptografar";
             this.cbCriptografar.UseVisualStyleBackColor = true;
+            this.cbCriptografar.Enter += new System.EventHandler(this.CbCriptografarEnter);
             // 
             // tbCertificado
             // 
@@ -1409,6 +1395,7 @@ namespace configurador
             this.tbCertificado.Name = "tbCertificado";
             this.tbCertificado.Size = new System.Drawing.Size(631, 20);
             this.tbCertificado.TabIndex = 5;
+            this.tbCertificado.Enter += new System.EventHandler(this.TbCertificadoEnter);
             // 
             // label5
             // 
@@ -1433,6 +1420,7 @@ namespace configurador
             this.btProcura.Text = "...";
             this.btProcura.UseVisualStyleBackColor = true;
             this.btProcura.Click += new System.EventHandler(this.BtProcuraClick);
+            this.btProcura.Enter += new System.EventHandler(this.BtProcuraEnter);
             // 
             // gbxAmbiente
             // 
@@ -1531,6 +1519,7 @@ namespace configurador
             this.btExcluirComp.TabIndex = 312;
             this.btExcluirComp.Text = "X";
             this.btExcluirComp.UseVisualStyleBackColor = true;
+            this.btExcluirComp.Click += new System.EventHandler(this.BtExcluirCompClick);
             // 
             // dgvComplemento
             // 
@@ -1701,6 +1690,9 @@ namespace configurador
         }
         private void BtExcluirCompClick(object sender, EventArgs e)
         {
+            // Removes the current complement row, never the new-row placeholder.
+            if (dgvComplemento.CurrentRow != null && !dgvComplemento.CurrentRow.IsNewRow)
+                dgvComplemento.Rows.Remove(dgvComplemento.CurrentRow);
         }
         private void TabXmlClick(object sender, EventArgs e)
         {
