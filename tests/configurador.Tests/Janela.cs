@@ -99,7 +99,7 @@ namespace configurador.Tests
         {
             return "<filial><cnpj>" + cnpj + "</cnpj><banco>" + banco + "</banco><plugin>" + plugin +
                 "</plugin><ambiente>h</ambiente><endpointprodboleto>pb</endpointprodboleto><endpointhomoboleto>hb</endpointhomoboleto>" +
-                "<endpointprodtoken>pt</endpointprodtoken><endpointhomotoken>ht</endpointhomotoken><certificado></certificado>" + extra + "</filial>";
+                "<endpointprodtoken>pt</endpointprodtoken><endpointhomotoken>ht</endpointhomotoken>" + extra + "</filial>";
         }
 
         public static string Parametros(params string[] filiais)

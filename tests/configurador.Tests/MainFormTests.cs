@@ -167,5 +167,82 @@ namespace configurador.Tests
                 Assert.Equal("2", j.Texto("tbCnpj"));
             }
         }
+
+        [Fact]
+        public void CriptografarGravaSenhaCifradaQueVoltaLegivel()
+        {
+            using (Janela j = new Janela(DoisRegistros).Abre())
+            {
+                j.Clica("btAltera");
+                j.C<CheckBox>("cbCriptografar").Checked = true;
+                j.Clica("btConfirma");
+                Assert.Contains("<criptografia>s</criptografia>", j.Arquivo);
+                Assert.DoesNotContain("<senha>abc</senha>", j.Arquivo);
+                Assert.Equal("abc", j.Texto("tbSenha"));
+
+                // A second save in the same session must not encrypt the password twice.
+                j.Clica("btProximo");
+                j.Clica("btAltera");
+                j.Clica("btConfirma");
+                j.Clica("btPrimeiro");
+                Assert.Equal("abc", j.Texto("tbSenha"));
+                j.Form.Dispose();
+                j.Abre();
+                Assert.Equal("abc", j.Texto("tbSenha"));
+                Assert.True(j.C<CheckBox>("cbCriptografar").Checked);
+            }
+        }
+
+        [Fact]
+        public void ComplementoGravadoEXExcluiLinhaSelecionada()
+        {
+            using (Janela j = new Janela(DoisRegistros).Abre())
+            {
+                j.Clica("btAltera");
+                j.C<TabControl>("tabComplemento").SelectedTab = j.C<TabPage>("tabComple");
+                DataGridView grade = j.C<DataGridView>("dgvComplemento");
+                grade.Rows.Add("conta", "123");
+                grade.Rows.Add(null, "sem nome");
+                grade.Rows.Add("carteira", "17");
+                grade.CurrentCell = grade[0, 0];
+                j.Clica("btExcluirComp");
+                grade.CurrentCell = grade[0, grade.RowCount - 1];
+                j.Clica("btExcluirComp");
+                j.Clica("btConfirma");
+                Assert.Contains("<Nome>carteira</Nome>", j.Arquivo);
+                Assert.DoesNotContain("agencia", j.Arquivo);
+                j.Clica("btProximo");
+                j.Clica("btPrimeiro");
+                Assert.Equal(new object[] { "conta", "carteira" }, Enumerable.Range(0, grade.RowCount - 1).Select(x => grade[0, x].Value));
+                Assert.Equal("17", grade[1, 1].Value);
+            }
+        }
+
+        [Fact]
+        public void AjudaNoFocoCnpjSemSeparadoresEFechar()
+        {
+            using (Janela j = new Janela(DoisRegistros).Abre())
+            {
+                j.Clica("btInclui");
+                j.C<TextBox>("tbSenha").Focus();
+                Application.DoEvents();
+                Assert.Equal("Digite a senha do certificado", j.Texto("lbMensagem"));
+                j.C<TextBox>("tbCnpj").Focus();
+                Application.DoEvents();
+                Assert.Equal("Digite o CNPJ da empresa(somente números)", j.Texto("lbMensagem"));
+
+                MethodInfo tecla = typeof(Control).GetMethod("OnKeyPress", BindingFlags.Instance | BindingFlags.NonPublic);
+                foreach (char c in "./-5")
+                {
+                    KeyPressEventArgs e = new KeyPressEventArgs(c);
+                    tecla.Invoke(j.C<TextBox>("tbCnpj"), new object[] { e });
+                    Assert.Equal(c != '5', e.Handled);
+                }
+
+                j.Clica("btCancela");
+                j.Clica("btFecha");
+                Assert.True(j.Form.IsDisposed || !j.Form.Visible);
+            }
+        }
     }
 }
