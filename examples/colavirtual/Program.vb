@@ -1,7 +1,5 @@
 ' The library's example: adds a message and a desk through the TableAdapters, lists them, sets a
 ' configuration value and reads it back, then resets the counters.
-Imports Configurador
-Imports Configurador.colavirtualDataSetTableAdapters
 
 Module Program
 
