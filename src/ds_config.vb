@@ -34,20 +34,11 @@ Namespace Configurador
             End Sub
         End Class
 
+        '''<summary>
+        '''The same table as colavirtualDataSet's puestos.
+        '''</summary>
         Public Class puestosDataTable
-            Inherits Global.System.Data.DataTable
-
-            Public Sub New()
-                MyBase.New("puestos")
-                colavirtualDataSet.AddIdentity(Me)
-                Me.Columns.Add("nombre", GetType(String))
-                Me.Columns.Add("fecha", GetType(Date))
-                Me.Columns.Add("idpersona", GetType(Integer))
-                Me.Columns.Add("habilitada", GetType(Boolean))
-                Me.Columns.Add("libre", GetType(Boolean))
-                Me.Columns.Add("servicio", GetType(String))
-                Me.Columns.Add("atender_prioridad", GetType(Boolean))
-            End Sub
+            Inherits colavirtualDataSet.puestosDataTable
         End Class
     End Class
 

@@ -143,4 +143,12 @@ Public Class TableAdapterTests
         fila("color") = "rojo"
         Assert.Throws(Of DBConcurrencyException)(Sub() adapter.Update(tabla))
     End Sub
+
+    <Fact>
+    Public Sub ComandoQueFalhaLancaSqlException()
+        Dim adapter As New videosTableAdapter()
+        Assert.Equal(1, adapter.Insert(88, "a", "a.mp4", True, True, True, True, True, True, True, True))
+        Assert.Throws(Of SqlClient.SqlException)(Function() adapter.Insert(88, "b", "b.mp4", True, True, True, True, True, True, True, True))
+        Assert.Equal(1, adapter.Delete(88, "a", "a.mp4", True, True, True, True, True, True, True, True))
+    End Sub
 End Class
