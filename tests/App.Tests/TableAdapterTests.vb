@@ -87,7 +87,7 @@ Public Class TableAdapterTests
     Public Sub Tickets()
         Ciclo(New ticketsTableAdapter(), New colavirtualDataSet.ticketsDataTable(), "finalizado", New Date(2026, 11, 30, 12, 0, 0),
               Nothing, 1, 2, "A001", "cajas", False, True, New Date(2026, 11, 30, 9, 0, 0), New Date(2026, 11, 30, 9, 5, 0), DBNull.Value,
-              False, DBNull.Value, False, "boton1", "deposito", "Su turno", "Caja 1", "C9", 1, "dato")
+              False, DBNull.Value, False, "boton1", "deposito", New String("t"c, 5000), "Caja 1", "C9", 1, "dato")
     End Sub
 
     <Fact>
