@@ -17,7 +17,10 @@ Public Class ServidorSql
         inicio.RedirectStandardOutput = True
         servidor = Process.Start(inicio)
         Dim linha As String = servidor.StandardOutput.ReadLine()
-        If linha Is Nothing OrElse Not linha.Contains("listening") Then
+        Do Until linha Is Nothing OrElse linha.Contains("listening")
+            linha = servidor.StandardOutput.ReadLine()
+        Loop
+        If linha Is Nothing Then
             Throw New InvalidOperationException("The SQL Server stand-in did not start: " & linha)
         End If
     End Sub
