@@ -10,11 +10,10 @@ using Microsoft.Data.Sqlite;
 
 namespace sqlserver
 {
-    /// <summary>A parameter of an RPC call: its name, its SQL Server type and its value.</summary>
+    /// <summary>A parameter of an RPC call: its name and its value.</summary>
     public class Parametro
     {
         public string Nome;
-        public string Tipo;
         public object Valor;
     }
 

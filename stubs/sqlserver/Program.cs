@@ -217,18 +217,15 @@ namespace sqlserver
             switch (tipo)
             {
                 case 0x26: // INTN
-                    p.Tipo = "int";
                     r.ReadByte();
                     byte tamanho = r.ReadByte();
                     p.Valor = tamanho == 0 ? null : tamanho == 1 ? r.ReadByte() : tamanho == 2 ? r.ReadInt16() : tamanho == 4 ? r.ReadInt32() : (object)r.ReadInt64();
                     break;
                 case 0x68: // BITN
-                    p.Tipo = "bit";
                     r.ReadByte();
                     p.Valor = r.ReadByte() == 0 ? null : (object)(r.ReadByte() != 0);
                     break;
                 case 0x6F: // DATETIMN
-                    p.Tipo = "datetime";
                     r.ReadByte();
                     byte bytes = r.ReadByte();
                     if (bytes == 4) p.Valor = Base.AddDays(r.ReadUInt16()).AddMinutes(r.ReadUInt16());
@@ -238,7 +235,6 @@ namespace sqlserver
                 case 0xEF: // NCHAR
                 case 0xA7: // BIGVARCHR
                 case 0xAF: // BIGCHAR
-                    p.Tipo = tipo == 0xE7 ? "nvarchar" : tipo == 0xEF ? "nchar" : "varchar";
                     ushort maximo = r.ReadUInt16();
                     r.ReadBytes(5);
                     byte[] texto = maximo == 0xFFFF ? LePlp(r) : LeCurto(r);
