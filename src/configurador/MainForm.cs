@@ -261,20 +261,23 @@ namespace configurador
                     filial.endpointprodtoken = tbUrlTokenProd.Text.Trim();
                     filial.endpointhomotoken = tbUrlTokenHomo.Text.Trim();
                     filial.criptografia = cbCriptografar.Checked ? "s" : "n";
-                    // Copies the grid rows that have a non-null Nome, wherever they stand,
-                    // skipping the new-row placeholder.
-                    ArrayList complementos = new ArrayList();
+                    // Counts the grid rows that have a non-null Nome, skipping the new-row
+                    // placeholder. It then copies those rows in order, wherever they stand in the
+                    // grid: row r skips the rows without a Nome.
+                    int compQtd = 0;
                     for (int x = 0; x < dgvComplemento.RowCount; x++)
                         if (!dgvComplemento.Rows[x].IsNewRow)
                             if (dgvComplemento[0, x].Value != null)
-                            {
-                                integrador_hub.parametrosFilialComplemento complemento = new integrador_hub.parametrosFilialComplemento();
-                                complemento.Nome = dgvComplemento[0, x].Value.ToString();
-                                // An empty Valor cell is stored as "" rather than null.
-                                complemento.Valor = dgvComplemento[1, x].Value != null ? dgvComplemento[1, x].Value.ToString() : "";
-                                complementos.Add(complemento);
-                            }
-                    filial.Complemento = (integrador_hub.parametrosFilialComplemento[])complementos.ToArray(typeof(integrador_hub.parametrosFilialComplemento));
+                                compQtd++;
+                    filial.Complemento = new integrador_hub.parametrosFilialComplemento[compQtd];
+                    for (int x = 0, r = 0; x < compQtd; x++, r++)
+                    {
+                        while (dgvComplemento[0, r].Value == null) r++;
+                        filial.Complemento[x] = new integrador_hub.parametrosFilialComplemento();
+                        filial.Complemento[x].Nome = dgvComplemento[0, r].Value.ToString();
+                        // An empty Valor cell is stored as "" rather than null.
+                        filial.Complemento[x].Valor = dgvComplemento[1, r].Value != null ? dgvComplemento[1, r].Value.ToString() : "";
+                    }
                     break;
                 }
                 ++i;
