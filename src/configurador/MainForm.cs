@@ -145,8 +145,7 @@ namespace configurador
                         try
                         {
                             hubbancariocomum.Criptografia cripto = new hubbancariocomum.Criptografia();
-                            string senhaDesc = cripto.Decrypt(filial.senha);
-                            filial.senha = senhaDesc;
+                            filial.senha = cripto.Decrypt(filial.senha);
                         }
                         catch
                         {
@@ -616,9 +615,8 @@ namespace configurador
                 this.Cursor = Cursors.WaitCursor;
                 if (this.inclui)
                 {
-                    foreach (object oFilial in this.filiais)
+                    foreach (integrador_hub.parametrosFilial filial in this.filiais)
                     {
-                        integrador_hub.parametrosFilial filial = (integrador_hub.parametrosFilial)oFilial;
                         // Duplicate rule for new records: with a CNPJ, the CNPJ and bank pair must
                         // be unique; with a blank CNPJ, the bank number alone must be unique. On a
                         // match the method returns before anything is saved.
@@ -766,10 +764,6 @@ namespace configurador
             {
                 try
                 {
-                    string[] arq = this.ofd.FileName.Split('\\');
-                    string arq1 = arq[arq.Length - 1];
-                    string[] arq2 = arq[arq.Length - 1].Split('.');
-
                     // The certificate is copied into the working directory as "<CNPJ>.pfx",
                     // replacing any earlier copy, and the form stores only that relative name.
                     // With an empty CNPJ the name is just ".pfx". Copy errors are swallowed and
